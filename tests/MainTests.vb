@@ -1,4 +1,7 @@
 Imports System.Reflection
+Imports DevExpress.XtraPdfViewer
+Imports DevExpress.XtraRichEdit
+Imports DevExpress.XtraSpreadsheet
 Imports DevExpress.XtraTab
 
 ''' <summary>
@@ -35,12 +38,12 @@ Public Class MainTests
             Dim first = Click(main.TileBarItem1)
             Dim second = Click(main.TileBarItem1)
             Assert.Equal("LannoRex Word", first.Text)
-            Dim editor = first.Controls.OfType(Of wordcontrol)().Single().RichEditControl1
+            Dim editor = first.Controls.OfType(Of wordcontrol)().Single().Controls.OfType(Of RichEditControl)().Single()
             ' Under Xvfb with no window manager Mono's SendKeys finds no active window, so the text goes in at
             ' the caret, where a keystroke puts it.
             editor.SelectedText = "Dear reader"
             Assert.Equal("Dear reader", editor.Text)
-            Assert.Equal("", second.Controls.OfType(Of wordcontrol)().Single().RichEditControl1.Text)
+            Assert.Equal("", second.Controls.OfType(Of wordcontrol)().Single().Controls.OfType(Of RichEditControl)().Single().Text)
         End Using
     End Sub
 
@@ -49,7 +52,7 @@ Public Class MainTests
         Using main = Shown()
             Dim page = Click(main.TileBarItem2)
             Assert.Equal("LannoRex Excel", page.Text)
-            Dim sheet = page.Controls.OfType(Of excelcontrol)().Single().SpreadsheetControl1
+            Dim sheet = page.Controls.OfType(Of excelcontrol)().Single().Controls.OfType(Of SpreadsheetControl)().Single()
             sheet.CurrentCell = sheet(1, 1)
             sheet.BeginEdit(True)
             sheet.EditingControl.Text = "42"
@@ -63,7 +66,7 @@ Public Class MainTests
         Using main = Shown()
             Dim page = Click(main.TileBarItem3)
             Assert.Equal("LannoRex PDF", page.Text)
-            Assert.Single(page.Controls.OfType(Of pdfcontrol)())
+            Assert.Single(page.Controls.OfType(Of pdfcontrol)().Single().Controls.OfType(Of PdfViewer)())
         End Using
     End Sub
 
@@ -95,6 +98,7 @@ Public Class MainTests
             Dim headers = main.XtraTabControl1.Controls.OfType(Of FlowLayoutPanel)().Single()
             headers.Controls.OfType(Of Button)().Single(Function(button) button.Tag Is word).PerformClick()
             Assert.Equal({pdf}, main.XtraTabControl1.TabPages)
+            Assert.Null(word.Parent)
             Assert.Equal("LannoRex Excel", Click(main.TileBarItem2).Text)
             Assert.Equal(2, main.XtraTabControl1.TabPages.Count)
         End Using
