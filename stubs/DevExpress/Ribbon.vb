@@ -1,5 +1,6 @@
 ' Stand-in for DevExpress's ribbon form, ribbon, status bar and look and feel: the ribbon and status bar
-' are plain panels docked at the top and bottom, the ribbon showing the application icon; skins are not rebuilt, they only hold what they are given.
+' are plain panels docked at the top and bottom, the ribbon showing the application icon; skins are not
+' rebuilt, they only hold what they are given.
 Namespace XtraBars
 
     Public Class BarItem

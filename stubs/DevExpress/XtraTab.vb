@@ -20,7 +20,6 @@ Namespace XtraTab
         Public Property ClosePageButtonShowMode As ClosePageButtonShowMode
         Public ReadOnly Property TabPages As XtraTabPageCollection
         Private ReadOnly headers As New FlowLayoutPanel With {.Dock = DockStyle.Top, .AutoSize = True}
-        Private shown As XtraTabPage
 
         Public Sub New()
             TabPages = New XtraTabPageCollection(Me)
@@ -28,7 +27,7 @@ Namespace XtraTab
 
         ''' <summary>Lays out the headers and pages again, showing the given page, or the last one when that is gone.</summary>
         Friend Sub ShowPage(page As XtraTabPage)
-            shown = If(TabPages.Contains(page), page, TabPages.LastOrDefault())
+            Dim shown = If(TabPages.Contains(page), page, TabPages.LastOrDefault())
             headers.Controls.Clear()
             Controls.Clear()
             For Each tabPage In TabPages
