@@ -85,6 +85,8 @@ Public Class Main
             ' Removing the page is what frees a slot under the two-document limit, since that
             ' limit counts every tab page.
             XtraTabControl1.TabPages.Remove(TryCast(arg.Page, DevExpress.XtraTab.XtraTabPage))
+            ' Removing only detaches the page, so it is disposed with its document control.
+            TryCast(arg.Page, DevExpress.XtraTab.XtraTabPage).Dispose()
         Catch ex As Exception
         End Try
     End Sub
