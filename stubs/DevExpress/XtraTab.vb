@@ -31,16 +31,15 @@ Namespace XtraTab
             headers.Controls.Clear()
             Controls.Clear()
             For Each tabPage In TabPages
-                Dim pageOfHeader = tabPage
                 tabPage.Dock = DockStyle.Fill
                 tabPage.Visible = tabPage Is shown
                 Controls.Add(tabPage)
                 Dim header As New Button With {.Text = tabPage.Text, .AutoSize = True}
-                AddHandler header.Click, Sub() ShowPage(pageOfHeader)
+                AddHandler header.Click, Sub() ShowPage(tabPage)
                 headers.Controls.Add(header)
                 If ClosePageButtonShowMode = ClosePageButtonShowMode.InAllTabPageHeaders Then
                     Dim close As New Button With {.Text = "x", .Width = 24, .Tag = tabPage}
-                    AddHandler close.Click, Sub() RaiseEvent CloseButtonClick(Me, New ViewInfo.ClosePageButtonEventArgs(pageOfHeader))
+                    AddHandler close.Click, Sub() RaiseEvent CloseButtonClick(Me, New ViewInfo.ClosePageButtonEventArgs(tabPage))
                     headers.Controls.Add(close)
                 End If
             Next
